@@ -65,8 +65,9 @@ Public Class Cliente
     End Sub
 
     Private Sub CargarTA()
-        ' The production endpoint is set again each time a ticket is loaded.
-        objWSFEV1.Url = "https://servicios1.afip.gov.ar/wsfev1/service.asmx"
+        ' The WSFEv1 endpoint from the settings (UrlWSFEV1 in app.config) is set again each time a
+        ' ticket is loaded.
+        objWSFEV1.Url = System.Configuration.ConfigurationManager.AppSettings("UrlWSFEV1")
         ' The ticket is kept per company as C:\FE\<Empresa>.xml, with the certificate at
         ' C:\FE\<Empresa>.pfx. The load below requires the ticket file to exist by then.
         Dim RutaTicketAcceso As String = "C:\FE\" & txtEmpresa.Text & ".xml"
