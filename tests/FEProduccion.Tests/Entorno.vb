@@ -1,3 +1,4 @@
+Imports System.Configuration
 Imports System.IO
 Imports System.Threading
 Imports System.Windows.Forms
@@ -22,15 +23,24 @@ Public Class Entorno
     Private ReadOnly carpetaAnterior As String = Environment.CurrentDirectory
     Private WithEvents cierraMensajes As New System.Windows.Forms.Timer With {.Interval = 200}
 
-    Public Sub New(Optional ByVal conStub As Boolean = True)
+    ''' <summary>
+    ''' Bajo Mono, el primer cliente de Web Services cambia el sistema de configuración por el de
+    ''' System.Web, que lee la del ejecutable del proceso (aquí el host de pruebas) y ya no el
+    ''' app.config de las pruebas. Se crea uno y se vuelve al sistema de antes.
+    ''' </summary>
+    Shared Sub New()
+        Dim sistema = GetType(ConfigurationManager).GetField("configSystem", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static)
+        ConfigurationManager.AppSettings.Get(0) ' carga el de las pruebas
+        Dim original = sistema.GetValue(Nothing)
+        Dim cliente As New FEProduccion.wsfev1.Service()
+        sistema.SetValue(Nothing, original)
+    End Sub
+
+    Public Sub New()
         Carpeta = Path.Combine(Path.GetTempPath(), "fe-" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(Carpeta)
         File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Prueba.pfx"), Path.Combine(Carpeta, "C:\FE\Prueba.pfx"))
         Environment.CurrentDirectory = Carpeta
-        If conStub Then IniciarStub()
-    End Sub
-
-    Public Sub IniciarStub()
         stub = New AfipStub.ServidorAfip(Prefijo)
     End Sub
 
@@ -65,11 +75,33 @@ Public Class Entorno
         Return File.ReadAllLines(Ruta(nombre))
     End Function
 
+    Public Function LeerXml(ByVal nombre As String) As Xml.XmlDocument
+        Dim documento As New Xml.XmlDocument()
+        documento.LoadXml(File.ReadAllText(Ruta(nombre)))
+        Return documento
+    End Function
+
     ''' <summary>Deja el archivo en C:\FE y espera a que el programa lo procese y lo borre.</summary>
     Public Sub Dejar(ByVal nombre As String, ByVal contenido As String)
         File.WriteAllText(Ruta(nombre), contenido)
         Esperar(Function() Not File.Exists(Ruta(nombre)), 30)
     End Sub
+
+    ''' <summary>Un comp.xml de la empresa Prueba; cuerpo trae los importes y los nodos opcionales.</summary>
+    Public Shared Function Comprobante(ByVal tipo As Integer, ByVal nro As Integer, ByVal fecha As String, ByVal cuerpo As String) As String
+        Return "<Comprobante><Empresa>Prueba</Empresa><CbteTipo>" & tipo & "</CbteTipo><PtoVta>1</PtoVta><CbteNum>" & nro &
+            "</CbteNum><CbteFch>" & fecha & "</CbteFch><DocTipo>80</DocTipo><DocNro>20111111112</DocNro>" & cuerpo & "</Comprobante>"
+    End Function
+
+    ''' <summary>Factura A de $ 1.210,00 con IVA 21 %.</summary>
+    Public Shared Function Factura(ByVal nro As Integer) As String
+        Return Comprobante(1, nro, "16/12/2026", "<Iva><AlicIva><Id>5</Id><BaseImp>1.000,00</BaseImp><Importe>210,00</Importe></AlicIva></Iva>" &
+            "<ImpTotal>1.210,00</ImpTotal><ImpNeto>1.000,00</ImpNeto><ImpIVA>210,00</ImpIVA>")
+    End Function
+
+    Public Shared Function Consulta(ByVal tipo As String, ByVal ptoVta As String) As String
+        Return "<Consulta><Empresa>Prueba</Empresa><CbteTipo>" & tipo & "</CbteTipo><PtoVta>" & ptoVta & "</PtoVta></Consulta>"
+    End Function
 
     Public Sub Esperar(ByVal condicion As Func(Of Boolean), ByVal segundos As Integer)
         Dim limite As Date = Now.AddSeconds(segundos)

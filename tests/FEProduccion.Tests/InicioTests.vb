@@ -6,7 +6,7 @@ Imports Xunit
 Public Class InicioTests
     <Fact>
     Public Sub AlAbrirFijaEsARYEmpiezaARevisarLaCarpeta_DetenerEIniciarLoCambian()
-        Using entorno As New Entorno(conStub:=False)
+        Using entorno As New Entorno()
             Dim form = entorno.Abrir()
             Dim timer = CType(form.GetType().GetProperty("Timer", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(form), System.Windows.Forms.Timer)
             Dim iniciar = entorno.Control(Of Button)("cmdIniciar")
