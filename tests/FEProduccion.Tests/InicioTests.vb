@@ -1,4 +1,3 @@
-Imports System.Globalization
 Imports System.Threading
 Imports System.Windows.Forms
 Imports Xunit
