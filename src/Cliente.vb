@@ -29,8 +29,9 @@ Public Class Cliente
             System.Threading.Thread.CurrentThread.CurrentCulture.NumberFormat.NumberDecimalSeparator = ","
             System.Threading.Thread.CurrentThread.CurrentCulture.NumberFormat.NumberGroupSeparator = "."
         End If
-        ' Starting the timer at load means polling begins without any user action.
-        cmdIniciar.PerformClick()
+        ' Starting the timer at load means polling begins without any user action. The handler is
+        ' called directly: PerformClick ignores a button that can't be selected yet, as on load.
+        cmdIniciar_Click(cmdIniciar, EventArgs.Empty)
     End Sub
 
     Private Sub LimpiarCampos()
@@ -330,10 +331,14 @@ Public Class Cliente
             cbtesAsoc(indCbtesAsoc) = cbteAsoc
         Next
 
+        ' The type is taken from the text before the first space, as in CompUltimoAutorizado, so
+        ' both list items and bare codes work.
+        Dim iCbteTipo As Long = Long.Parse(cboCbteTipo.Text.Split(CChar(" "))(0))
+
         'CBU, Alias y CVU del cliente.
         Dim optionals(2) As wsfev1.Opcional
         ' Types 201 and 206 send CBU, alias and a fixed "SCA" value under ids 2101, 2102 and 27.
-        If Long.Parse(cboCbteTipo.Text) = 201 Or Long.Parse(cboCbteTipo.Text) = 206 Then
+        If iCbteTipo = 201 Or iCbteTipo = 206 Then
             Dim opc1 As New wsfev1.Opcional
             opc1.Id = 2101
             opc1.Valor = txtCBU.Text
@@ -351,7 +356,7 @@ Public Class Cliente
         End If
 
         ' Types 203 and 208 replace the array with a single optional, id 22 with value "S".
-        If Long.Parse(cboCbteTipo.Text) = 203 Or Long.Parse(cboCbteTipo.Text) = 208 Then
+        If iCbteTipo = 203 Or iCbteTipo = 208 Then
             ReDim optionals(0)
             Dim opc3 As New wsfev1.Opcional
             opc3.Id = 22
@@ -368,7 +373,7 @@ Public Class Cliente
 
         ' One detail record per request, with CbteDesde and CbteHasta both set to the same number.
         FeCabReq.CantReg = 1
-        FeCabReq.CbteTipo = CInt(cboCbteTipo.Text)
+        FeCabReq.CbteTipo = CInt(iCbteTipo)
         FeCabReq.PtoVta = CInt(txtPtoVta.Text)
 
         Dim fedetreq0 As New wsfev1.FECAEDetRequest
@@ -399,7 +404,7 @@ Public Class Cliente
                 .PeriodoAsoc = period
             End If
             ' Optionals are attached only for types above 200.
-            If Long.Parse(cboCbteTipo.Text) > 200 Then
+            If iCbteTipo > 200 Then
                 .Opcionales = optionals
             End If
 
@@ -427,12 +432,13 @@ Public Class Cliente
 
         ' directorio y archivo donde se almacena la salida de la aplicación (tipo log)
         Dim fileNameRes As String = "C:\FE\resul.txt"
+        Dim wLog As StreamWriter = Nothing
 
         Try
             ' resul.txt is overwritten for each invoice. The first line is the result, then CAE
             ' and its expiry only when the result is "A", then errors, events and observations as
-            ' "code: message".
-            Dim wLog As New StreamWriter(fileNameRes)
+            ' "code: message". An answer with errors only, and no header, counts as "R".
+            wLog = New StreamWriter(fileNameRes)
 
             ' Invoco al webservice
             FeCAEResp = objWSFEV1.FECAESolicitar(FEAuthRequest, FeCAEReq)
@@ -444,9 +450,9 @@ Public Class Cliente
                 XsRespuesta.Serialize(swRespuesta, FeCAEResp)
                 swRespuesta.Close()
 
-                wLog.WriteLine(FeCAEResp.FeCabResp.Resultado.ToString())
+                wLog.WriteLine(If(FeCAEResp.FeCabResp Is Nothing, "R", FeCAEResp.FeCabResp.Resultado.ToString()))
 
-                If FeCAEResp.FeCabResp.Resultado = "A" Then
+                If FeCAEResp.FeCabResp IsNot Nothing AndAlso FeCAEResp.FeCabResp.Resultado = "A" Then
                     txtCAE.Text = FeCAEResp.FeDetResp(0).CAE
                     txtCAEFchVto.Text = FeCAEResp.FeDetResp(0).CAEFchVto
 
@@ -467,7 +473,7 @@ Public Class Cliente
                 Next
             End If
 
-            If FeCAEResp.FeDetResp(0).Observaciones IsNot Nothing Then
+            If FeCAEResp.FeDetResp IsNot Nothing AndAlso FeCAEResp.FeDetResp(0).Observaciones IsNot Nothing Then
                 For i = 0 To FeCAEResp.FeDetResp(0).Observaciones.Length - 1
                     wLog.WriteLine(FeCAEResp.FeDetResp(0).Observaciones(i).Code.ToString() + ": " + FeCAEResp.FeDetResp(0).Observaciones(i).Msg.ToString())
                 Next
@@ -475,6 +481,13 @@ Public Class Cliente
 
             wLog.Close()
         Catch ex As Exception
+            ' A failed call still leaves a status line ("R") and the message, as a failed lookup
+            ' of the last number does.
+            If wLog IsNot Nothing Then wLog.Close()
+            wLog = New StreamWriter(fileNameRes)
+            wLog.WriteLine("R")
+            wLog.WriteLine(ex.Message)
+            wLog.Close()
         End Try
     End Sub
 
@@ -495,13 +508,15 @@ Public Class Cliente
         Dim FeCompConsRes As wsfev1.FECompConsultaResponse  'Response
 
         FeCompConsReq.PtoVta = CInt(txtPtoVta.Text)
-        FeCompConsReq.CbteTipo = CInt(cboCbteTipo.Text)
+        FeCompConsReq.CbteTipo = CInt(cboCbteTipo.Text.Split(CChar(" "))(0))
         FeCompConsReq.CbteNro = CLng(txtCbteNro.Text)
 
         Dim fileNameRes As String = "C:\FE\resul.txt"
+        Dim wLog As StreamWriter = Nothing
 
         Try
-            Dim wLog As New StreamWriter(fileNameRes)
+            ' A lookup with errors only, and no result, counts as "R".
+            wLog = New StreamWriter(fileNameRes)
 
             ' Invoco al webservice
             FeCompConsRes = objWSFEV1.FECompConsultar(FEAuthRequest, FeCompConsReq)
@@ -514,11 +529,11 @@ Public Class Cliente
                 XsRespuesta.Serialize(swRespuesta, FeCompConsRes)
                 swRespuesta.Close()
 
-                wLog.WriteLine(FeCompConsRes.ResultGet.Resultado.ToString())
+                wLog.WriteLine(If(FeCompConsRes.ResultGet Is Nothing, "R", FeCompConsRes.ResultGet.Resultado.ToString()))
 
                 ' The authorization code is copied only when the lookup reports "A" and the
                 ' emission type is CAE.
-                If (FeCompConsRes.ResultGet.Resultado = "A") And (FeCompConsRes.ResultGet.EmisionTipo = "CAE") Then
+                If FeCompConsRes.ResultGet IsNot Nothing AndAlso ((FeCompConsRes.ResultGet.Resultado = "A") And (FeCompConsRes.ResultGet.EmisionTipo = "CAE")) Then
                     txtCAE.Text = FeCompConsRes.ResultGet.CodAutorizacion
                     txtCAEFchVto.Text = FeCompConsRes.ResultGet.FchVto
 
@@ -541,6 +556,11 @@ Public Class Cliente
 
             wLog.Close()
         Catch ex As Exception
+            If wLog IsNot Nothing Then wLog.Close()
+            wLog = New StreamWriter(fileNameRes)
+            wLog.WriteLine("R")
+            wLog.WriteLine(ex.Message)
+            wLog.Close()
             MessageBox.Show(ex.Message)
         End Try
 
@@ -634,28 +654,37 @@ Public Class Cliente
             ' messages, and without this stop another tick could start on the same file.
             Timer.Enabled = False
 
-            CargarComprobante(rutaComprobante)
+            Try
+                CargarComprobante(rutaComprobante)
 
-            Dim ultimoN As Long = CompUltimoAutorizado(txtEmpresa.Text)
-            Dim cbteNro As Long = Long.Parse(txtCbteNro.Text)
+                Dim ultimoN As Long = CompUltimoAutorizado(txtEmpresa.Text)
+                Dim cbteNro As Long = Long.Parse(txtCbteNro.Text)
 
-            ' -1 marks a failed lookup of the last number. The result file still starts with a
-            ' status line ("R") followed by the message, in the same layout SolicitarCAE writes.
-            If ultimoN = -1 Then
-                Dim sw As New StreamWriter(rutaResultado)
-                sw.WriteLine("R")
-                sw.WriteLine("No se pudo obtener el número del último comprobante autorizado. Intentelo nuevamente.")
-                sw.Close()
-            Else
-                ' A number above the last one authorized is new and gets requested. Otherwise it
-                ' is only looked up. With last = 120, number 121 is requested and 120 or lower is
-                ' looked up.
-                If cbteNro > ultimoN Then
-                    SolicitarCAE()
+                ' -1 marks a failed lookup of the last number. The result file still starts with a
+                ' status line ("R") followed by the message, in the same layout SolicitarCAE writes.
+                If ultimoN = -1 Then
+                    Dim sw As New StreamWriter(rutaResultado)
+                    sw.WriteLine("R")
+                    sw.WriteLine("No se pudo obtener el número del último comprobante autorizado. Intentelo nuevamente.")
+                    sw.Close()
                 Else
-                    ConsultarComprobante()
+                    ' A number above the last one authorized is new and gets requested. Otherwise it
+                    ' is only looked up. With last = 120, number 121 is requested and 120 or lower is
+                    ' looked up.
+                    If cbteNro > ultimoN Then
+                        SolicitarCAE()
+                    Else
+                        ConsultarComprobante()
+                    End If
                 End If
-            End If
+            Catch ex As Exception
+                ' An invoice file that can't be read or sent gets the same layout, with the
+                ' message, and is removed below like any other, so polling goes on.
+                Dim swError As New StreamWriter(rutaResultado)
+                swError.WriteLine("R")
+                swError.WriteLine(ex.Message)
+                swError.Close()
+            End Try
 
             Try
                 ' Deleting the file is what stops it being handled again. If the delete fails, the
@@ -675,21 +704,29 @@ Public Class Cliente
                 Exit Sub
             End If
 
-            Dim xmlConsulta As XmlDocument = New XmlDocument()
-            xmlConsulta.Load(rutaConsulta)
+            Try
+                Dim xmlConsulta As XmlDocument = New XmlDocument()
+                xmlConsulta.Load(rutaConsulta)
 
-            txtEmpresa.Text = xmlConsulta.SelectSingleNode("/Consulta/Empresa").InnerText()
-            cboCbteTipo.Text = xmlConsulta.SelectSingleNode("/Consulta/CbteTipo").InnerText()
-            txtPtoVta.Text = xmlConsulta.SelectSingleNode("/Consulta/PtoVta").InnerText()
+                txtEmpresa.Text = xmlConsulta.SelectSingleNode("/Consulta/Empresa").InnerText()
+                cboCbteTipo.Text = xmlConsulta.SelectSingleNode("/Consulta/CbteTipo").InnerText()
+                txtPtoVta.Text = xmlConsulta.SelectSingleNode("/Consulta/PtoVta").InnerText()
+                ' The ticket of the company named in the query, as CargarComprobante does for an invoice.
+                CargarTA()
 
-            Dim ultimoN As Long = CompUltimoAutorizado(txtEmpresa.Text)
-            ' ulti.txt receives the last authorized number: -1 after a service failure, 0 after a
-            ' validation exit.
-            Dim wLog As New StreamWriter(rutaUltAutorizado)
+                Dim ultimoN As Long = CompUltimoAutorizado(txtEmpresa.Text)
+                ' ulti.txt receives the last authorized number: -1 after a service failure or a query
+                ' file that can't be read, 0 after a validation exit.
+                Dim wLog As New StreamWriter(rutaUltAutorizado)
 
-            wLog.WriteLine(ultimoN)
+                wLog.WriteLine(ultimoN)
 
-            wLog.Close()
+                wLog.Close()
+            Catch ex As Exception
+                Dim swError As New StreamWriter(rutaUltAutorizado)
+                swError.WriteLine(-1)
+                swError.Close()
+            End Try
 
             Try
                 FileIO.FileSystem.DeleteFile(rutaConsulta)

@@ -49,6 +49,12 @@ Public Class Entorno
         stub = Nothing
     End Sub
 
+    ''' <summary>Un stand-in nuevo, con otra clave de firma: los tickets del anterior ya no valen.</summary>
+    Public Sub ReiniciarStub()
+        DetenerStub()
+        stub = New AfipStub.ServidorAfip(Prefijo)
+    End Sub
+
     ''' <summary>Abre el formulario como el programa: al cargarse empieza a revisar la carpeta.</summary>
     Public Function Abrir() As FEProduccion.Cliente
         Form = New FEProduccion.Cliente()
@@ -88,7 +94,7 @@ Public Class Entorno
     End Sub
 
     ''' <summary>Un comp.xml de la empresa Prueba; cuerpo trae los importes y los nodos opcionales.</summary>
-    Public Shared Function Comprobante(ByVal tipo As Integer, ByVal nro As Integer, ByVal fecha As String, ByVal cuerpo As String) As String
+    Public Shared Function Comprobante(ByVal tipo As String, ByVal nro As Integer, ByVal fecha As String, ByVal cuerpo As String) As String
         Return "<Comprobante><Empresa>Prueba</Empresa><CbteTipo>" & tipo & "</CbteTipo><PtoVta>1</PtoVta><CbteNum>" & nro &
             "</CbteNum><CbteFch>" & fecha & "</CbteFch><DocTipo>80</DocTipo><DocNro>20111111112</DocNro>" & cuerpo & "</Comprobante>"
     End Function

@@ -77,6 +77,58 @@ Public Class ReglasTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub ElTipoComoEnLaListaSirveParaPedirYConsultar()
+        Using entorno As New Entorno()
+            entorno.Abrir()
+            Dim factura = Entorno.Comprobante("06 Factura B", 1, "16/12/2026", "<ImpTotal>100,00</ImpTotal><ImpNeto>100,00</ImpNeto>")
+
+            entorno.Dejar("comp.xml", factura)
+            Dim autorizada = entorno.Leer("resul.txt")
+            Assert.Equal("A", autorizada(0))
+            Dim pedido = entorno.LeerXml("WSFEV1_arrayFECAEDetRequest.xml")
+            Assert.Equal("6", pedido.SelectSingleNode("//fe:FeCabReq/fe:CbteTipo", Espacios(pedido)).InnerText)
+
+            entorno.Dejar("comp.xml", factura)
+            Assert.Equal(autorizada, entorno.Leer("resul.txt"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub UnaRespuestaSoloConErroresDejaRYLosErrores()
+        Using entorno As New Entorno()
+            entorno.Abrir()
+            entorno.Dejar("comp.xml", Entorno.Factura(1))
+
+            ' Consultar un número sin registro: 602 y ningún ResultGet
+            entorno.Dejar("comp.xml", Entorno.Factura(0))
+            Assert.Equal({"R", "602: No existen datos en nuestros registros para los parametros ingresados."}, entorno.Leer("resul.txt"))
+
+            ' Un stand-in nuevo no acepta el ticket guardado: el pedido vuelve con Errors y sin cabecera ni detalle
+            entorno.ReiniciarStub()
+            entorno.Dejar("comp.xml", Entorno.Factura(1))
+            Assert.Equal({"R", "600: ValidacionDeToken: firma inválida"}, entorno.Leer("resul.txt"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub UnArchivoQueNoSePuedeLeerSeContestaYLaRevisionSigue()
+        Using entorno As New Entorno()
+            entorno.Abrir()
+
+            entorno.Dejar("comp.xml", "<Comprobante><Empresa>Prueba</Empresa><CbteTipo>1</CbteTipo></Comprobante>")
+            Dim resultado = entorno.Leer("resul.txt")
+            Assert.Equal(2, resultado.Length)
+            Assert.Equal("R", resultado(0))
+
+            entorno.Dejar("cons.xml", "<Consulta><Empresa>Prueba</Empresa></Consulta>")
+            Assert.Equal({"-1"}, entorno.Leer("ulti.txt"))
+
+            entorno.Dejar("comp.xml", Entorno.Factura(1))
+            Assert.Equal("A", entorno.Leer("resul.txt")(0))
+        End Using
+    End Sub
+
     Private Shared Function Espacios(ByVal nodo As XmlNode) As XmlNamespaceManager
         Dim espacio As New XmlNamespaceManager(If(nodo.OwnerDocument, CType(nodo, XmlDocument)).NameTable)
         espacio.AddNamespace("fe", "http://ar.gov.afip.dif.FEV1/")

@@ -53,6 +53,12 @@ Public Class TrabajosTests
 
             entorno.Dejar("cons.xml", Entorno.Consulta("6", "1"))
             Assert.Equal({"0"}, entorno.Leer("ulti.txt"))
+
+            ' Otra empresa (otro CUIT) con el ticket de Prueba todavía vigente: se usa el suyo
+            File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Otra.pfx"), entorno.Ruta("Otra.pfx"))
+            entorno.Dejar("cons.xml", "<Consulta><Empresa>Otra</Empresa><CbteTipo>1</CbteTipo><PtoVta>1</PtoVta></Consulta>")
+            Assert.Equal({"0"}, entorno.Leer("ulti.txt"))
+            Assert.Equal("30712345671", entorno.Texto("txtCUITTA"))
         End Using
     End Sub
 
