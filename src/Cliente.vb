@@ -484,10 +484,7 @@ Public Class Cliente
             ' A failed call still leaves a status line ("R") and the message, as a failed lookup
             ' of the last number does.
             If wLog IsNot Nothing Then wLog.Close()
-            wLog = New StreamWriter(fileNameRes)
-            wLog.WriteLine("R")
-            wLog.WriteLine(ex.Message)
-            wLog.Close()
+            EscribirRechazo(fileNameRes, ex.Message)
         End Try
     End Sub
 
@@ -557,13 +554,20 @@ Public Class Cliente
             wLog.Close()
         Catch ex As Exception
             If wLog IsNot Nothing Then wLog.Close()
-            wLog = New StreamWriter(fileNameRes)
-            wLog.WriteLine("R")
-            wLog.WriteLine(ex.Message)
-            wLog.Close()
+            EscribirRechazo(fileNameRes, ex.Message)
             MessageBox.Show(ex.Message)
         End Try
 
+    End Sub
+
+    ''' <summary>
+    ''' Writes the result file of a failure: the status line "R" and then the message.
+    ''' </summary>
+    Private Sub EscribirRechazo(ByVal ruta As String, ByVal mensaje As String)
+        Dim sw As New StreamWriter(ruta)
+        sw.WriteLine("R")
+        sw.WriteLine(mensaje)
+        sw.Close()
     End Sub
 
     Private Function CompUltimoAutorizado(Empresa As String) As Long
@@ -663,10 +667,7 @@ Public Class Cliente
                 ' -1 marks a failed lookup of the last number. The result file still starts with a
                 ' status line ("R") followed by the message, in the same layout SolicitarCAE writes.
                 If ultimoN = -1 Then
-                    Dim sw As New StreamWriter(rutaResultado)
-                    sw.WriteLine("R")
-                    sw.WriteLine("No se pudo obtener el número del último comprobante autorizado. Intentelo nuevamente.")
-                    sw.Close()
+                    EscribirRechazo(rutaResultado, "No se pudo obtener el número del último comprobante autorizado. Intentelo nuevamente.")
                 Else
                     ' A number above the last one authorized is new and gets requested. Otherwise it
                     ' is only looked up. With last = 120, number 121 is requested and 120 or lower is
@@ -680,10 +681,7 @@ Public Class Cliente
             Catch ex As Exception
                 ' An invoice file that can't be read or sent gets the same layout, with the
                 ' message, and is removed below like any other, so polling goes on.
-                Dim swError As New StreamWriter(rutaResultado)
-                swError.WriteLine("R")
-                swError.WriteLine(ex.Message)
-                swError.Close()
+                EscribirRechazo(rutaResultado, ex.Message)
             End Try
 
             Try
