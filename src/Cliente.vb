@@ -291,7 +291,7 @@ Public Class Cliente
         ' Instanciar varabilesobjWSFE
         Dim FeCabReq As New wsfev1.FECAECabRequest 'Cabecera
         Dim FeCAEReq As New wsfev1.FECAERequest    'Request
-        Dim FeCAEResp As New wsfev1.FECAEResponse  'Response
+        Dim FeCAEResp As wsfev1.FECAEResponse  'Response
 
         Dim FeDetReq(0) As wsfev1.FECAEDetRequest 'Detalle del request
 
@@ -367,8 +367,8 @@ Public Class Cliente
         Dim period As New wsfev1.Periodo()
         'Periodo (Del comprobante asociado (203 o 208))
         If TxtFechaDesde.Text <> "" And TxtFechaHasta.Text <> "" Then
-            period.FchDesde() = TxtFechaDesde.Text
-            period.FchHasta() = TxtFechaHasta.Text
+            period.FchDesde = TxtFechaDesde.Text
+            period.FchHasta = TxtFechaHasta.Text
         End If
 
         ' One detail record per request, with CbteDesde and CbteHasta both set to the same number.
@@ -378,7 +378,7 @@ Public Class Cliente
 
         Dim fedetreq0 As New wsfev1.FECAEDetRequest
         With fedetreq0
-            .Concepto = CInt("01")
+            .Concepto = 1
             .DocTipo = CInt(cboDocTipo.Text)
             ' An empty document number is written back as "0" before conversion, so the text box
             ' shows 0 afterwards.
@@ -612,7 +612,7 @@ Public Class Cliente
             resp = objWSFEV1.FECompUltimoAutorizado(FEAuthRequest, CInt(iPtoVta), CInt(iCbteTipo))
 
             If resp IsNot Nothing Then
-                resultado = CLng(resp.CbteNro.ToString)
+                resultado = resp.CbteNro
             End If
 
             If resp.Errors IsNot Nothing Then
