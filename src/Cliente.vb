@@ -307,16 +307,16 @@ Public Class Cliente
             iva(indIva) = alic
         Next
 
-        Dim opc(gridTributos.RowCount - 1) As wsfev1.Tributo
-        Dim indOpc As Integer = 0
-        For indOpc = 0 To gridTributos.RowCount - 1
-            Dim opci As New wsfev1.Tributo
-            opci.Id = gridTributos.Rows(indOpc).Cells(0).Value
-            opci.Desc = gridTributos.Rows(indOpc).Cells(1).Value
-            opci.BaseImp = gridTributos.Rows(indOpc).Cells(2).Value
-            opci.Alic = gridTributos.Rows(indOpc).Cells(3).Value
-            opci.Importe = gridTributos.Rows(indOpc).Cells(4).Value
-            opc(indOpc) = opci
+        Dim tributos(gridTributos.RowCount - 1) As wsfev1.Tributo
+        Dim indTributos As Integer = 0
+        For indTributos = 0 To gridTributos.RowCount - 1
+            Dim tributo As New wsfev1.Tributo
+            tributo.Id = gridTributos.Rows(indTributos).Cells(0).Value
+            tributo.Desc = gridTributos.Rows(indTributos).Cells(1).Value
+            tributo.BaseImp = gridTributos.Rows(indTributos).Cells(2).Value
+            tributo.Alic = gridTributos.Rows(indTributos).Cells(3).Value
+            tributo.Importe = gridTributos.Rows(indTributos).Cells(4).Value
+            tributos(indTributos) = tributo
         Next
 
         Dim cbtesAsoc(gridCbteAsoc.RowCount - 1) As wsfev1.CbteAsoc
@@ -410,7 +410,7 @@ Public Class Cliente
 
             If iva.Length <> 0 Then .Iva = iva
 
-            If opc.Length <> 0 Then .Tributos = opc
+            If tributos.Length <> 0 Then .Tributos = tributos
 
             If cbtesAsoc.Length <> 0 Then .CbtesAsoc = cbtesAsoc
 
